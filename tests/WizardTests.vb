@@ -31,13 +31,13 @@ Public Class WizardTests
     Sub NextOpensTheFolderPageAtTheDesktopWhileTheProgramStaysUp()
         UiThread.Run(
             Sub()
-                Dim welcome As Form = Nothing, folderPage As Form2 = Nothing, shownFolder As String = Nothing
+                Dim welcome As Form1 = Nothing, folderPage As Form2 = Nothing, shownFolder As String = Nothing
                 Dim timer As New Timer With {.Interval = 300}
                 AddHandler timer.Tick,
                     Sub()
                         If welcome Is Nothing Then
                             welcome = Setup.My.Forms.Form1
-                            Setup.My.Forms.Form1.次へボタン.PerformClick()
+                            welcome.次へボタン.PerformClick()
                         ElseIf folderPage Is Nothing Then
                             ' Still running after the welcome page closed: the folder page keeps the program up.
                             folderPage = Setup.My.Forms.Form2
