@@ -7,7 +7,7 @@ Public Class WizardTests
     End Function
 
     <Fact>
-    Sub StartShowsTheWelcomePageAndKeepsRunning()
+    Sub StartKeepsTheProgramRunning()
         Using program = Process.Start("mono", """" & GetType(Setup.Form1).Assembly.Location & """")
             Dim ended = program.WaitForExit(4000)
             If Not ended Then program.Kill()
