@@ -32,6 +32,7 @@ Public Class Form2
             'テキストボックスに選択されたフォルダを表示する
             インストールパス.Text = fbd.SelectedPath
         End If
+        fbd.Dispose()
 
     End Sub
 
@@ -66,9 +67,9 @@ Public Class Form2
             End If
             ' FileMode.Create truncates an existing file, so reinstalling replaces the previous
             ' program.
-            Dim binarystream As New FileStream(rel, FileMode.Create, FileAccess.Write)
-            binarystream.Write(binarydata, 0, binarydata.Length)
-            binarystream.Close()
+            Using binarystream As New FileStream(rel, FileMode.Create, FileAccess.Write)
+                binarystream.Write(binarydata, 0, binarydata.Length)
+            End Using
 
             ' The shortcut always goes on the desktop, whatever folder was chosen.
             Dim myShortCutPath As String = GetFolderPath(SpecialFolder.DesktopDirectory) & "\デジタル文字シート.lnk"   'ショートカットファイルのPath
