@@ -52,28 +52,28 @@ Public Class Form2
             ' A folder of "C:\A" gives "C:\A\Mojisheet\デジタル文字シート.exe"; an empty box yields a path
             ' relative to the current directory.
             Dim installFolder As String = Path.Combine(インストールパス.Text, "Mojisheet\")
-            Dim rel As String = Path.Combine(installFolder, "デジタル文字シート.exe")
+            Dim exePath As String = Path.Combine(installFolder, "デジタル文字シート.exe")
             If (IO.Directory.Exists(installFolder)) = True Then
             Else
                 ' CreateDirectory also creates any missing parent folders.
                 Dim makefolder = IO.Directory.CreateDirectory(installFolder)
             End If
             Dim binarydata As Byte() = My.Resources.Resources.デジタル文字シート
-            If System.IO.File.Exists(rel) Then
+            If System.IO.File.Exists(exePath) Then
             Else
                 ' ファイル作成
-                Dim outstream As FileStream = System.IO.File.Create(rel)
+                Dim outstream As FileStream = System.IO.File.Create(exePath)
                 outstream.Close()
             End If
             ' FileMode.Create truncates an existing file, so reinstalling replaces the previous
             ' program.
-            Using binarystream As New FileStream(rel, FileMode.Create, FileAccess.Write)
+            Using binarystream As New FileStream(exePath, FileMode.Create, FileAccess.Write)
                 binarystream.Write(binarydata, 0, binarydata.Length)
             End Using
 
             ' The shortcut always goes on the desktop, whatever folder was chosen.
             Dim myShortCutPath As String = GetFolderPath(SpecialFolder.DesktopDirectory) & "\デジタル文字シート.lnk"   'ショートカットファイルのPath
-            Dim myTargetPath As String = rel  'リンク元Path
+            Dim myTargetPath As String = exePath  'リンク元Path
 
             'ショートカット作成処理をします
             ショートカット作成(myShortCutPath, myTargetPath)
