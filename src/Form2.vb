@@ -56,7 +56,7 @@ Public Class Form2
             If (IO.Directory.Exists(installFolder)) = True Then
             Else
                 ' CreateDirectory also creates any missing parent folders.
-                Dim makefolder = IO.Directory.CreateDirectory(installFolder)
+                IO.Directory.CreateDirectory(installFolder)
             End If
             Dim binarydata As Byte() = My.Resources.Resources.デジタル文字シート
             If System.IO.File.Exists(exePath) Then
@@ -73,10 +73,9 @@ Public Class Form2
 
             ' The shortcut always goes on the desktop, whatever folder was chosen.
             Dim myShortCutPath As String = GetFolderPath(SpecialFolder.DesktopDirectory) & "\デジタル文字シート.lnk"   'ショートカットファイルのPath
-            Dim myTargetPath As String = exePath  'リンク元Path
 
             'ショートカット作成処理をします
-            ショートカット作成(myShortCutPath, myTargetPath)
+            ショートカット作成(myShortCutPath, exePath)
 
             MsgBox("デジタル文字シートは正常にインストールされました")
 
