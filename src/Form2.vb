@@ -91,23 +91,23 @@ Public Class Form2
 
     Private Sub ショートカット作成(ByVal myShortCutPath As String, ByVal myTargetPath As String)
         Dim MyTypeShell As Type               'Type作成
-        Dim MyTypeShPath As Object            'Object作成
-        Dim MyFolder As Object          'Object作成
+        Dim MyShell As Object            'Object作成
+        Dim MyShortcut As Object          'Object作成
 
         MyTypeShell = Type.GetTypeFromCLSID(New Guid("72C24DD5-D70A-438B-8A42-98424B88AFB8")) '「WSHShell」
-        MyTypeShPath = System.Activator.CreateInstance(MyTypeShell)
+        MyShell = System.Activator.CreateInstance(MyTypeShell)
 
         ' CreateShortcut, TargetPath and Save are late bound on Object, so this file needs Option
         ' Strict Off.
-        MyFolder = MyTypeShPath.CreateShortcut(myShortCutPath) 'ショートカットファイルの場所とファイル名を指定
-        MyFolder.TargetPath = myTargetPath                  'リンク元の指定をします
+        MyShortcut = MyShell.CreateShortcut(myShortCutPath) 'ショートカットファイルの場所とファイル名を指定
+        MyShortcut.TargetPath = myTargetPath                  'リンク元の指定をします
         ' ",0" picks the first icon inside the program file.
-        MyFolder.IconLocation = myTargetPath & ",0"
-        MyFolder.Save()                                     'ショートカットの作成を行う
+        MyShortcut.IconLocation = myTargetPath & ",0"
+        MyShortcut.Save()                                     'ショートカットの作成を行う
 
         ' Releasing both COM objects here frees them without waiting for garbage collection.
-        System.Runtime.InteropServices.Marshal.FinalReleaseComObject(MyFolder)       'インスタンス参照を解放します
-        System.Runtime.InteropServices.Marshal.FinalReleaseComObject(MyTypeShPath)   'インスタンス参照を解放します
+        System.Runtime.InteropServices.Marshal.FinalReleaseComObject(MyShortcut)       'インスタンス参照を解放します
+        System.Runtime.InteropServices.Marshal.FinalReleaseComObject(MyShell)   'インスタンス参照を解放します
         MyTypeShell = Nothing
 
     End Sub
